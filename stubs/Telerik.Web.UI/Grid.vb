@@ -1,0 +1,327 @@
+' Stand-in for Telerik.Web.UI (a commercial control library that no registry serves): the grid. It asks
+' for its rows through NeedDataSource on each request, renders one page of them and pages by postback.
+' Sorting, filtering, grouping and column resizing or reordering keep their settings and do nothing.
+Imports System.Web
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+
+Namespace Telerik.Web.UI
+    Public Class RadGrid
+        Inherits WebControl
+        Implements INamingContainer, IPostBackEventHandler
+
+        Private _bound As Boolean
+        Private _pageCount As Integer
+
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Div)
+        End Sub
+
+        Public Property AllowSorting As Boolean
+        Public Property Skin As String
+        Public Property AutoGenerateColumns As Boolean
+        Public Property AllowFilteringByColumn As Boolean
+        Public Property ShowStatusBar As Boolean
+        Public Property EnableLinqExpressions As Boolean
+        Public Property AllowMultiRowSelection As Boolean
+        Public Property DataSource As Object
+        Public ReadOnly Property MasterTableView As New GridTableView
+        Public ReadOnly Property GroupingSettings As New GridGroupingSettings
+        Public ReadOnly Property ClientSettings As New GridClientSettings
+        Public ReadOnly Property FilterMenu As New GridFilterMenu
+
+        Public Event NeedDataSource As GridNeedDataSourceEventHandler
+
+        Public Property AllowPaging As Boolean
+            Get
+                Return CBool(If(ViewState("AllowPaging"), False))
+            End Get
+            Set(value As Boolean)
+                ViewState("AllowPaging") = value
+            End Set
+        End Property
+
+        Public Property PageSize As Integer
+            Get
+                Return CInt(If(ViewState("PageSize"), 10))
+            End Get
+            Set(value As Integer)
+                ViewState("PageSize") = value
+            End Set
+        End Property
+
+        Private Property PageIndex As Integer
+            Get
+                Return CInt(If(ViewState("PageIndex"), 0))
+            End Get
+            Set(value As Integer)
+                ViewState("PageIndex") = value
+            End Set
+        End Property
+
+        Public Sub Rebind()
+            DataSource = Nothing
+            _bound = False
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            ' A postback from a control in a row (a row's menu) needs the rows back before its event is raised.
+            If Page.IsPostBack AndAlso If(Page.Request.Form("__EVENTTARGET"), "").StartsWith(UniqueID & IdSeparator) Then BindRows()
+        End Sub
+
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            If Not _bound Then BindRows()
+            MyBase.OnPreRender(e)
+            Dim events = ClientSettings.ClientEvents
+            Page.ClientScript.RegisterStartupScript(GetType(RadGrid), ClientID, $"TelerikStub.gridLoaded('{ClientID}', '{events.OnRowCreated}', '{events.OnRowSelected}', '{events.OnRowDeselected}');", True)
+        End Sub
+
+        Private ReadOnly Property Columns As IEnumerable(Of GridColumn)
+            Get
+                Return MasterTableView.Columns.Where(Function(column) column.Visible)
+            End Get
+        End Property
+
+        Private Sub BindRows()
+            If DataSource Is Nothing Then RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs)
+            Dim rows = DataItems.Rows(DataSource)
+            Dim size = If(AllowPaging, PageSize, Math.Max(1, rows.Count))
+            PageIndex = Math.Max(0, Math.Min(PageIndex, (rows.Count - 1) \ size))
+            _pageCount = Math.Max(1, (rows.Count + size - 1) \ size)
+            Controls.Clear()
+            For i = PageIndex * size To Math.Min(rows.Count, (PageIndex + 1) * size) - 1
+                Dim item As New GridDataItem(rows(i), i) With {.ID = "i" & Controls.Count}
+                For Each column In Columns
+                    Dim cell As New PlaceHolder
+                    column.InitializeCell(cell, item)
+                    item.Controls.Add(cell)
+                Next
+                Controls.Add(item)
+                item.DataBind()
+            Next
+            _bound = True
+        End Sub
+
+        Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
+            MyBase.AddAttributesToRender(writer)
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "RadGrid RadGrid_" & Skin)
+        End Sub
+
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgMasterTable")
+            writer.RenderBeginTag(HtmlTextWriterTag.Table)
+            writer.RenderBeginTag(HtmlTextWriterTag.Thead)
+            writer.RenderBeginTag(HtmlTextWriterTag.Tr)
+            For Each column In Columns
+                column.HeaderStyle.AddAttributesToRender(writer)
+                writer.RenderBeginTag(HtmlTextWriterTag.Th)
+                writer.WriteEncodedText(column.HeaderText)
+                writer.RenderEndTag()
+            Next
+            writer.RenderEndTag()
+            writer.RenderEndTag()
+            writer.RenderBeginTag(HtmlTextWriterTag.Tbody)
+            For Each item As GridDataItem In Controls
+                For Each key In If(MasterTableView.ClientDataKeyNames, {})
+                    writer.AddAttribute("data-" & key, Convert.ToString(item.GetDataKeyValue(key)))
+                Next
+                writer.AddAttribute(HtmlTextWriterAttribute.Class, If(item.DataItemIndex Mod 2 = 0, "rgRow", "rgAltRow"))
+                writer.RenderBeginTag(HtmlTextWriterTag.Tr)
+                Dim cells = item.Controls.GetEnumerator()
+                For Each column In Columns
+                    cells.MoveNext()
+                    column.ItemStyle.AddAttributesToRender(writer)
+                    writer.RenderBeginTag(HtmlTextWriterTag.Td)
+                    CType(cells.Current, Control).RenderControl(writer)
+                    writer.RenderEndTag()
+                Next
+                writer.RenderEndTag()
+            Next
+            If Controls.Count = 0 Then
+                writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgNoRecords")
+                writer.RenderBeginTag(HtmlTextWriterTag.Tr)
+                writer.AddAttribute(HtmlTextWriterAttribute.Colspan, Columns.Count().ToString())
+                writer.RenderBeginTag(HtmlTextWriterTag.Td)
+                writer.Write("No records to display.")
+                writer.RenderEndTag()
+                writer.RenderEndTag()
+            End If
+            writer.RenderEndTag()
+            writer.RenderEndTag()
+            If AllowPaging AndAlso _pageCount > 1 Then RenderPager(writer)
+        End Sub
+
+        Private Sub RenderPager(writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgPager")
+            writer.RenderBeginTag(HtmlTextWriterTag.Div)
+            RenderPagerLink(writer, "Prev", "&lt; Prev", PageIndex > 0)
+            writer.Write($" Page {PageIndex + 1} of {_pageCount} ")
+            RenderPagerLink(writer, "Next", "Next &gt;", PageIndex + 1 < _pageCount)
+            writer.RenderEndTag()
+        End Sub
+
+        Private Sub RenderPagerLink(writer As HtmlTextWriter, argument As String, text As String, enabled As Boolean)
+            If enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Href, Page.ClientScript.GetPostBackClientHyperlink(Me, argument))
+            writer.RenderBeginTag(HtmlTextWriterTag.A)
+            writer.Write(text)
+            writer.RenderEndTag()
+        End Sub
+
+        Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
+            PageIndex += If(eventArgument = "Next", 1, -1)
+            Rebind()
+        End Sub
+    End Class
+
+    Public Delegate Sub GridNeedDataSourceEventHandler(sender As Object, e As GridNeedDataSourceEventArgs)
+
+    Public Class GridNeedDataSourceEventArgs
+        Inherits EventArgs
+    End Class
+
+    ''' <summary>A row: the naming container its cells' controls are data-bound in.</summary>
+    Public Class GridItem
+        Inherits Control
+        Implements IDataItemContainer
+
+        Public Sub New(dataItem As Object, index As Integer)
+            Me.DataItem = dataItem
+            DataItemIndex = index
+        End Sub
+
+        Public ReadOnly Property DataItem As Object Implements IDataItemContainer.DataItem
+        Public ReadOnly Property DataItemIndex As Integer Implements IDataItemContainer.DataItemIndex
+        Public ReadOnly Property DisplayIndex As Integer Implements IDataItemContainer.DisplayIndex
+            Get
+                Return DataItemIndex
+            End Get
+        End Property
+    End Class
+
+    Public Class GridDataItem
+        Inherits GridItem
+
+        Public Sub New(dataItem As Object, index As Integer)
+            MyBase.New(dataItem, index)
+        End Sub
+
+        Public Function GetDataKeyValue(keyName As String) As Object
+            Return DataBinder.Eval(DataItem, keyName)
+        End Function
+    End Class
+
+    Public Class GridTableView
+        Public Property DataKeyNames As String()
+        Public Property ClientDataKeyNames As String()
+        Public ReadOnly Property PagerStyle As New GridPagerStyle
+        Public ReadOnly Property Columns As New GridColumnCollection
+    End Class
+
+    Public Class GridPagerStyle
+        Public Property Mode As GridPagerMode
+    End Class
+
+    Public Enum GridPagerMode
+        NextPrev
+        Advanced
+    End Enum
+
+    Public Class GridColumnCollection
+        Inherits List(Of GridColumn)
+    End Class
+
+    Public MustInherit Class GridColumn
+        Public Property UniqueName As String
+        Public Property HeaderText As String
+        Public Property DataField As String
+        Public Property SortExpression As String
+        Public Property DataType As Type
+        Public Property Visible As Boolean = True
+        Public Property Display As Boolean = True
+        Public Property Reorderable As Boolean = True
+        Public Property AllowFiltering As Boolean = True
+        Public Property AutoPostBackOnFilter As Boolean
+        Public Property CurrentFilterFunction As GridKnownFunction
+        Public ReadOnly Property HeaderStyle As New TableItemStyle
+        Public ReadOnly Property ItemStyle As New TableItemStyle
+
+        Friend MustOverride Sub InitializeCell(cell As Control, item As GridDataItem)
+    End Class
+
+    Public Class GridTemplateColumn
+        Inherits GridColumn
+
+        Public Property ItemTemplate As ITemplate
+
+        Friend Overrides Sub InitializeCell(cell As Control, item As GridDataItem)
+            ItemTemplate.InstantiateIn(cell)
+        End Sub
+    End Class
+
+    Public Class GridDateTimeColumn
+        Inherits GridColumn
+
+        Public Property FilterControlWidth As Unit
+
+        Friend Overrides Sub InitializeCell(cell As Control, item As GridDataItem)
+            cell.Controls.Add(New LiteralControl(HttpUtility.HtmlEncode(Convert.ToString(DataBinder.Eval(item.DataItem, DataField)))))
+        End Sub
+    End Class
+
+    Public Class GridClientSelectColumn
+        Inherits GridColumn
+
+        Friend Overrides Sub InitializeCell(cell As Control, item As GridDataItem)
+            cell.Controls.Add(New LiteralControl("<input type=""checkbox"" class=""rgSelect"" />"))
+        End Sub
+    End Class
+
+    Public Enum GridKnownFunction
+        Contains
+    End Enum
+
+    Public Class GridGroupingSettings
+        Public Property CaseSensitive As Boolean
+    End Class
+
+    Public Class GridClientSettings
+        Public Property AllowColumnsReorder As Boolean
+        Public Property ReorderColumnsOnClient As Boolean
+        Public Property ColumnsReorderMethod As GridColumnsReorderMethod
+        Public Property EnableRowHoverStyle As Boolean
+        Public ReadOnly Property Selecting As New GridSelecting
+        Public ReadOnly Property Resizing As New GridResizing
+        Public ReadOnly Property ClientEvents As New GridClientEvents
+
+        Public Enum GridColumnsReorderMethod
+            Reorder
+        End Enum
+    End Class
+
+    Public Class GridSelecting
+        Public Property AllowRowSelect As Boolean
+        Public Property UseClientSelectColumnOnly As Boolean
+    End Class
+
+    Public Class GridResizing
+        Public Property AllowResizeToFit As Boolean
+        Public Property AllowColumnResize As Boolean
+        Public Property AllowRowResize As Boolean
+        Public Property ResizeGridOnColumnResize As Boolean
+        Public Property ClipCellContentOnResize As Boolean
+        Public Property EnableRealTimeResize As Boolean
+    End Class
+
+    Public Class GridClientEvents
+        Public Property OnRowCreated As String
+        Public Property OnRowSelected As String
+        Public Property OnRowDeselected As String
+    End Class
+
+    Public Class GridFilterMenu
+        Public Property Skin As String
+        Public Property EnableTheming As Boolean
+        Public ReadOnly Property CollapseAnimation As New AnimationSettings
+    End Class
+End Namespace
