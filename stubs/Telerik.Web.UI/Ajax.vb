@@ -1,5 +1,6 @@
 ' Stand-in for Telerik.Web.UI (a commercial control library that no registry serves): the script and
-' AJAX parts. Pages post back in full, so the AJAX manager and panels only keep their settings.
+' AJAX parts, and what the other parts share. Pages post back in full, so the AJAX manager and panels only
+' keep their settings.
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -69,6 +70,25 @@ Namespace Telerik.Web.UI
     Public Enum AnimationType
         OutQuint
     End Enum
+
+    ''' <summary>A naming container of one data item (a grid row, an autocomplete item), data-bound with it.</summary>
+    Public MustInherit Class DataItemContainer
+        Inherits Control
+        Implements IDataItemContainer
+
+        Protected Sub New(dataItem As Object, index As Integer)
+            Me.DataItem = dataItem
+            DataItemIndex = index
+        End Sub
+
+        Public ReadOnly Property DataItem As Object Implements IDataItemContainer.DataItem
+        Public ReadOnly Property DataItemIndex As Integer Implements IDataItemContainer.DataItemIndex
+        Public ReadOnly Property DisplayIndex As Integer Implements IDataItemContainer.DisplayIndex
+            Get
+                Return DataItemIndex
+            End Get
+        End Property
+    End Class
 
     ''' <summary>The rows of a data source: a DataTable's rows as DataRowViews, else the items of the enumerable.</summary>
     Friend Module DataItems

@@ -180,23 +180,12 @@ Namespace Telerik.Web.UI
         Inherits EventArgs
     End Class
 
-    ''' <summary>A row: the naming container its cells' controls are data-bound in.</summary>
     Public Class GridItem
-        Inherits Control
-        Implements IDataItemContainer
+        Inherits DataItemContainer
 
         Public Sub New(dataItem As Object, index As Integer)
-            Me.DataItem = dataItem
-            DataItemIndex = index
+            MyBase.New(dataItem, index)
         End Sub
-
-        Public ReadOnly Property DataItem As Object Implements IDataItemContainer.DataItem
-        Public ReadOnly Property DataItemIndex As Integer Implements IDataItemContainer.DataItemIndex
-        Public ReadOnly Property DisplayIndex As Integer Implements IDataItemContainer.DisplayIndex
-            Get
-                Return DataItemIndex
-            End Get
-        End Property
     End Class
 
     Public Class GridDataItem

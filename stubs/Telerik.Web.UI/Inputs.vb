@@ -246,20 +246,10 @@ End Namespace
 Namespace Telerik.Web.UI.AutoCompleteBox
     ''' <summary>The naming container that one data item of a RadAutoCompleteBox is rendered in.</summary>
     Public Class DropDownItem
-        Inherits Control
-        Implements IDataItemContainer
+        Inherits DataItemContainer
 
         Public Sub New(dataItem As Object, index As Integer)
-            Me.DataItem = dataItem
-            DataItemIndex = index
+            MyBase.New(dataItem, index)
         End Sub
-
-        Public ReadOnly Property DataItem As Object Implements IDataItemContainer.DataItem
-        Public ReadOnly Property DataItemIndex As Integer Implements IDataItemContainer.DataItemIndex
-        Public ReadOnly Property DisplayIndex As Integer Implements IDataItemContainer.DisplayIndex
-            Get
-                Return DataItemIndex
-            End Get
-        End Property
     End Class
 End Namespace
