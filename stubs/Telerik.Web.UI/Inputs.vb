@@ -2,7 +2,6 @@
 ' rendered as plain HTML form fields whose posted values become their state.
 Imports System.Collections.Specialized
 Imports System.Globalization
-Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
