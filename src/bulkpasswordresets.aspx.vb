@@ -50,6 +50,7 @@ Public Class admin_passwords_bulkpasswordresets
         "CASE p.ResetEnabled WHEN 1 THEN 'Password resets are enabled' ELSE 'Password resets are disabled' END AS ResetTooltip, " &
         "CASE p.HeartbeatEnabled WHEN 1 THEN '~/images/black-heartbeat-enabled-16.png' ELSE '~/images/black-heartbeat-disabled-16.png' END AS HeartbeatImage, " &
         "CASE p.HeartbeatEnabled WHEN 1 THEN 'Heartbeat is enabled' ELSE 'Heartbeat is disabled' END AS HeartbeatTooltip, " &
+        "CASE p.ResetEnabled WHEN 1 THEN 'Enabled' ELSE 'Disabled' END AS ResetStatus, CASE p.HeartbeatEnabled WHEN 1 THEN 'Enabled' ELSE 'Disabled' END AS HeartbeatStatus, " &
         "(SELECT COUNT(*) FROM PasswordResetDependencies r WHERE r.PasswordID = p.PasswordID) AS Dependencies "
     Private Const PasswordTables As String = "FROM Passwords p JOIN PasswordLists l ON l.PasswordListID = p.PasswordListID JOIN Sites s ON s.SiteID = l.SiteID " &
         "LEFT JOIN AccountTypes t ON t.AccountTypeID = p.AccountTypeID LEFT JOIN Hosts h ON h.HostID = p.HostID LEFT JOIN ADDomains d ON d.ADDomainID = p.ADDomainID "

@@ -1,6 +1,7 @@
 ' Stand-in for Telerik.Web.UI (a commercial control library that no registry serves): the grid. It asks
-' for its rows through NeedDataSource on each request, renders one page of them and pages by postback.
-' Sorting, filtering, grouping and column resizing or reordering keep their settings and do nothing.
+' for its rows through NeedDataSource on each request, keeps those its column filters match, sorts them and renders
+' one page of them; it pages, sorts (a header link) and filters (a text box per column, Contains) by postback. There
+' are no sorting or filter menus; grouping and column resizing or reordering keep their settings and do nothing.
 Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
@@ -59,6 +60,33 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
+        Private Property SortExpression As String
+            Get
+                Return CStr(ViewState("SortExpression"))
+            End Get
+            Set(value As String)
+                ViewState("SortExpression") = value
+            End Set
+        End Property
+
+        Private Property SortDescending As Boolean
+            Get
+                Return CBool(If(ViewState("SortDescending"), False))
+            End Get
+            Set(value As Boolean)
+                ViewState("SortDescending") = value
+            End Set
+        End Property
+
+        Private Property Filter(column As GridColumn) As String
+            Get
+                Return If(CStr(ViewState("Filter$" & column.UniqueName)), "")
+            End Get
+            Set(value As String)
+                ViewState("Filter$" & column.UniqueName) = value
+            End Set
+        End Property
+
         Public Sub Rebind()
             DataSource = Nothing
             _bound = False
@@ -66,6 +94,13 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
+            ' The filter boxes' text, posted with the form; a changed filter goes back to the first page.
+            For Each column In FilterColumns
+                Dim text = Page.Request.Form(FilterBoxName(column))
+                If text Is Nothing OrElse text = Filter(column) Then Continue For
+                Filter(column) = text
+                PageIndex = 0
+            Next
             ' A postback from a control in a row (a row's menu) needs the rows back before its event is raised.
             If Page.IsPostBack AndAlso If(Page.Request.Form("__EVENTTARGET"), "").StartsWith(UniqueID & IdSeparator) Then BindRows()
         End Sub
@@ -83,9 +118,36 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
+        Private ReadOnly Property FilterColumns As IEnumerable(Of GridColumn)
+            Get
+                Return Columns.Where(Function(column) AllowFilteringByColumn AndAlso column.AllowFiltering AndAlso Not String.IsNullOrEmpty(column.DataField))
+            End Get
+        End Property
+
+        Private Function FilterBoxName(column As GridColumn) As String
+            Return UniqueID & IdSeparator & "Filter" & IdSeparator & column.UniqueName
+        End Function
+
+        ' Whether a row's value of each filtered column, as text, contains the filter's text.
+        Private Function Matches(row As Object) As Boolean
+            Dim comparison = If(GroupingSettings.CaseSensitive, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
+            Return FilterColumns.All(Function(column) Convert.ToString(DataBinder.Eval(row, column.DataField)).IndexOf(Filter(column), comparison) >= 0)
+        End Function
+
+        ' Compares two values of the sort field; an empty (NULL) value comes first.
+        Private Shared Function CompareValues(x As Object, y As Object) As Integer
+            If IsDBNull(x) OrElse IsDBNull(y) Then Return (Not IsDBNull(x)).CompareTo(Not IsDBNull(y))
+            Return Comparer.Default.Compare(x, y)
+        End Function
+
         Private Sub BindRows()
             If DataSource Is Nothing Then RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs)
-            Dim rows = DataItems.Rows(DataSource)
+            Dim rows = DataItems.Rows(DataSource).Where(AddressOf Matches).ToList()
+            If SortExpression IsNot Nothing Then
+                Dim key As Func(Of Object, Object) = Function(row) DataBinder.Eval(row, SortExpression)
+                Dim nullsFirst = Comparer(Of Object).Create(AddressOf CompareValues)
+                rows = If(SortDescending, rows.OrderByDescending(key, nullsFirst), rows.OrderBy(key, nullsFirst)).ToList()
+            End If
             Dim size = If(AllowPaging, PageSize, Math.Max(1, rows.Count))
             PageIndex = Math.Max(0, Math.Min(PageIndex, (rows.Count - 1) \ size))
             _pageCount = Math.Max(1, (rows.Count + size - 1) \ size)
@@ -116,10 +178,18 @@ Namespace Telerik.Web.UI
             For Each column In Columns
                 column.HeaderStyle.AddAttributesToRender(writer)
                 writer.RenderBeginTag(HtmlTextWriterTag.Th)
-                writer.WriteEncodedText(column.HeaderText)
+                If AllowSorting AndAlso Not String.IsNullOrEmpty(column.SortExpression) Then
+                    writer.AddAttribute(HtmlTextWriterAttribute.Href, Page.ClientScript.GetPostBackClientHyperlink(Me, "Sort$" & column.SortExpression))
+                    writer.RenderBeginTag(HtmlTextWriterTag.A)
+                    writer.WriteEncodedText(column.HeaderText)
+                    writer.RenderEndTag()
+                Else
+                    writer.WriteEncodedText(column.HeaderText)
+                End If
                 writer.RenderEndTag()
             Next
             writer.RenderEndTag()
+            If AllowFilteringByColumn Then RenderFilterRow(writer)
             writer.RenderEndTag()
             writer.RenderBeginTag(HtmlTextWriterTag.Tbody)
             For Each item As GridDataItem In Controls
@@ -152,6 +222,25 @@ Namespace Telerik.Web.UI
             If AllowPaging AndAlso _pageCount > 1 Then RenderPager(writer)
         End Sub
 
+        Private Sub RenderFilterRow(writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgFilterRow")
+            writer.RenderBeginTag(HtmlTextWriterTag.Tr)
+            For Each column In Columns
+                writer.RenderBeginTag(HtmlTextWriterTag.Td)
+                If FilterColumns.Contains(column) Then
+                    writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
+                    writer.AddAttribute(HtmlTextWriterAttribute.Name, FilterBoxName(column))
+                    writer.AddAttribute(HtmlTextWriterAttribute.Value, Filter(column))
+                    writer.AddAttribute(HtmlTextWriterAttribute.Onchange, Page.ClientScript.GetPostBackEventReference(Me, "Filter"))
+                    writer.AddStyleAttribute(HtmlTextWriterStyle.Width, "90%")
+                    writer.RenderBeginTag(HtmlTextWriterTag.Input)
+                    writer.RenderEndTag()
+                End If
+                writer.RenderEndTag()
+            Next
+            writer.RenderEndTag()
+        End Sub
+
         Private Sub RenderPager(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgPager")
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
@@ -169,7 +258,14 @@ Namespace Telerik.Web.UI
         End Sub
 
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
-            PageIndex += If(eventArgument = "Next", 1, -1)
+            If eventArgument.StartsWith("Sort$") Then
+                ' The first click on a column sorts ascending, a second click on the same column descending.
+                Dim expression = eventArgument.Substring(5)
+                SortDescending = expression = SortExpression AndAlso Not SortDescending
+                SortExpression = expression
+            ElseIf eventArgument <> "Filter" Then
+                PageIndex += If(eventArgument = "Next", 1, -1)
+            End If
             Rebind()
         End Sub
     End Class
