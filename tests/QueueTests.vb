@@ -88,6 +88,17 @@ Public Class QueueTests
     End Sub
 
     <Fact>
+    Public Sub TheQueueGridSortsAndFiltersToo()
+        Dim page = EmptiedQueue()
+        page.PostBack("AddSelectedRecordsButton", "SelectedIDs", "1,6,8")
+        page.PostBack("RadGrid2", "__EVENTARGUMENT", "Sort$Title")
+        page.PostBack("RadGrid2", "__EVENTARGUMENT", "Sort$Title")
+        Assert.Equal({8, 1, 6}, page.PasswordIDs("RadGrid2"))
+        page.PostBack("RadGrid2", "__EVENTARGUMENT", "Filter", "RadGrid2$Filter$SiteLocation", "head")
+        Assert.Equal({8, 1}, page.PasswordIDs("RadGrid2"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteAllEmptiesTheQueue()
         Dim page As New PageClient
         page.PostBack("AddSelectedRecordsButton", "SelectedIDs", "10,11")
