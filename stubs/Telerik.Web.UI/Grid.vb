@@ -178,14 +178,7 @@ Namespace Telerik.Web.UI
             For Each column In Columns
                 column.HeaderStyle.AddAttributesToRender(writer)
                 writer.RenderBeginTag(HtmlTextWriterTag.Th)
-                If AllowSorting AndAlso Not String.IsNullOrEmpty(column.SortExpression) Then
-                    writer.AddAttribute(HtmlTextWriterAttribute.Href, Page.ClientScript.GetPostBackClientHyperlink(Me, "Sort$" & column.SortExpression))
-                    writer.RenderBeginTag(HtmlTextWriterTag.A)
-                    writer.WriteEncodedText(column.HeaderText)
-                    writer.RenderEndTag()
-                Else
-                    writer.WriteEncodedText(column.HeaderText)
-                End If
+                RenderPostBackLink(writer, "Sort$" & column.SortExpression, HttpUtility.HtmlEncode(column.HeaderText), AllowSorting AndAlso Not String.IsNullOrEmpty(column.SortExpression))
                 writer.RenderEndTag()
             Next
             writer.RenderEndTag()
@@ -244,13 +237,13 @@ Namespace Telerik.Web.UI
         Private Sub RenderPager(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgPager")
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
-            RenderPagerLink(writer, "Prev", "&lt; Prev", PageIndex > 0)
+            RenderPostBackLink(writer, "Prev", "&lt; Prev", PageIndex > 0)
             writer.Write($" Page {PageIndex + 1} of {_pageCount} ")
-            RenderPagerLink(writer, "Next", "Next &gt;", PageIndex + 1 < _pageCount)
+            RenderPostBackLink(writer, "Next", "Next &gt;", PageIndex + 1 < _pageCount)
             writer.RenderEndTag()
         End Sub
 
-        Private Sub RenderPagerLink(writer As HtmlTextWriter, argument As String, text As String, enabled As Boolean)
+        Private Sub RenderPostBackLink(writer As HtmlTextWriter, argument As String, text As String, enabled As Boolean)
             If enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Href, Page.ClientScript.GetPostBackClientHyperlink(Me, argument))
             writer.RenderBeginTag(HtmlTextWriterTag.A)
             writer.Write(text)
