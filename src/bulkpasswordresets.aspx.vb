@@ -62,6 +62,7 @@ Public Class admin_passwords_bulkpasswordresets
             Sites.Items.Add(New RadComboBoxItem(site("SiteLocation"), site("SiteID")))
         Next
         If Not IsPostBack Then RadDatePicker1.SelectedDate = Now
+        SelectedRecordCount.Text = "Selected Records: " & SelectedIDs.Text.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries).Length
     End Sub
 
     Private Sub SearchButton_Click(sender As Object, e As EventArgs) Handles SearchButton.Click

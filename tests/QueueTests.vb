@@ -17,6 +17,7 @@ Public Class QueueTests
         page.Search("Bob Leaver", "0", False)
         page.PostBack("RadGrid1", "__EVENTARGUMENT", "Next", "SelectedIDs", "3,8")
         Assert.Equal("3,8", page.FormFields()("SelectedIDs"))
+        Assert.Equal("Selected Records: 2", page.Text("SelectedRecordCount"))
         Assert.Contains("<input type=""checkbox"" class=""rgSelect"" />", page.Row("RadGrid1", 8))
         Assert.Contains("TelerikStub.gridLoaded('RadGrid1', 'rowCreated', 'rowSelected', 'rowDeselected')", page.Html)
     End Sub
@@ -74,8 +75,11 @@ Public Class QueueTests
         Dim page = EmptiedQueue()
         page.PostBack("AddSelectedRecordsButton", "SelectedIDs", "4,5,7")
         Dim menu = Regex.Match(page.Row("RadGrid2", 5), "__doPostBack\(&#39;([^&]+)&#39;,&#39;([0-9:]+)&#39;\)")
+        ' Meanwhile another session queues a reset that comes first: the menu still deletes the row it was shown in.
+        Dim other As New PageClient
+        other.PostBack("AddSelectedRecordsButton", "SelectedIDs", "8", "RadDatePicker1", "2026-01-01 00:00")
         page.PostBack(menu.Groups(1).Value, "__EVENTARGUMENT", menu.Groups(2).Value)
-        Assert.Equal({4, 7}, page.PasswordIDs("RadGrid2").OrderBy(Function(id) id))
+        Assert.Equal({4, 7, 8}, page.PasswordIDs("RadGrid2").OrderBy(Function(id) id))
     End Sub
 
     <Fact>

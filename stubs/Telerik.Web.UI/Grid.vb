@@ -101,8 +101,15 @@ Namespace Telerik.Web.UI
                 Filter(column) = text
                 PageIndex = 0
             Next
-            ' A postback from a control in a row (a row's menu) needs the rows back before its event is raised.
-            If Page.IsPostBack AndAlso If(Page.Request.Form("__EVENTTARGET"), "").StartsWith(UniqueID & IdSeparator) Then BindRows()
+            ' A postback from a control in a row (a row's menu) needs the rows back before its event is raised, each
+            ' with the data keys it was rendered with, though the data may have changed since.
+            If Page.IsPostBack AndAlso If(Page.Request.Form("__EVENTTARGET"), "").StartsWith(UniqueID & IdSeparator) Then
+                Dim renderedKeys = CType(ViewState("DataKeys"), ArrayList)
+                BindRows()
+                For i = 0 To Math.Min(Controls.Count, renderedKeys.Count) - 1
+                    CType(Controls(i), GridDataItem).DataKeyValues = CType(renderedKeys(i), Hashtable)
+                Next
+            End If
         End Sub
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
@@ -154,6 +161,9 @@ Namespace Telerik.Web.UI
             Controls.Clear()
             For i = PageIndex * size To Math.Min(rows.Count, (PageIndex + 1) * size) - 1
                 Dim item As New GridDataItem(rows(i), i) With {.ID = "i" & Controls.Count}
+                For Each key In If(MasterTableView.DataKeyNames, {})
+                    item.DataKeyValues(key) = DataBinder.Eval(rows(i), key)
+                Next
                 For Each column In Columns
                     Dim cell As New PlaceHolder
                     column.InitializeCell(cell, item)
@@ -162,6 +172,7 @@ Namespace Telerik.Web.UI
                 Controls.Add(item)
                 item.DataBind()
             Next
+            ViewState("DataKeys") = New ArrayList(Controls.Cast(Of GridDataItem)().Select(Function(item) item.DataKeyValues).ToArray())
             _bound = True
         End Sub
 
@@ -187,7 +198,7 @@ Namespace Telerik.Web.UI
             writer.RenderBeginTag(HtmlTextWriterTag.Tbody)
             For Each item As GridDataItem In Controls
                 For Each key In If(MasterTableView.ClientDataKeyNames, {})
-                    writer.AddAttribute("data-" & key, Convert.ToString(item.GetDataKeyValue(key)))
+                    writer.AddAttribute("data-" & key, Convert.ToString(DataBinder.Eval(item.DataItem, key)))
                 Next
                 writer.AddAttribute(HtmlTextWriterAttribute.Class, If(item.DataItemIndex Mod 2 = 0, "rgRow", "rgAltRow"))
                 writer.RenderBeginTag(HtmlTextWriterTag.Tr)
@@ -284,8 +295,11 @@ Namespace Telerik.Web.UI
             MyBase.New(dataItem, index)
         End Sub
 
+        ' The row's values of the table's DataKeyNames.
+        Friend Property DataKeyValues As New Hashtable
+
         Public Function GetDataKeyValue(keyName As String) As Object
-            Return DataBinder.Eval(DataItem, keyName)
+            Return DataKeyValues(keyName)
         End Function
     End Class
 
